@@ -1,0 +1,103 @@
+''' <summary>
+''' Drives Form1 as the program does: a new form, shown so that Form1_Load reads config.ini
+''' beside the program, and its buttons clicked. The message boxes the handlers show are
+''' closed by a timer, as a user would close them.
+''' </summary>
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly configPath As String = Path.Combine(Application.StartupPath, "config.ini")
+    Private ReadOnly workDir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly startDir As String = Environment.CurrentDirectory
+
+    Public Sub New()
+        Directory.CreateDirectory(workDir)
+        Environment.CurrentDirectory = workDir
+        File.Delete(configPath)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.CurrentDirectory = startDir
+        File.Delete(configPath)
+        Directory.Delete(workDir, True)
+    End Sub
+
+    Private Shared Function OpenForm(ParamArray configLines As String()) As Form1
+        If configLines.Length > 0 Then
+            File.WriteAllLines(Path.Combine(Application.StartupPath, "config.ini"), {"[setting]"}.Concat(configLines))
+        End If
+        Dim form As New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    Private Shared Function Find(Of T As Control)(form As Form1, name As String) As T
+        Return DirectCast(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>Clicks the button and closes the message box it opens.</summary>
+    Private Shared Sub ClickAndCloseMessage(form As Form1, button As String)
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                            box.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Find(Of Button)(form, button).PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsConfigValuesOnTheForm()
+        Using form = OpenForm("wait_range=7", "act_type=1", "round_type=3", "round_direc=-1", "atk_accel=2")
+            Assert.Equal("7", Find(Of TextBox)(form, "wait_range").Text)
+            Assert.True(Find(Of CheckBox)(form, "check_act_type").Checked)
+            Assert.True(Find(Of RadioButton)(form, "radio_round_type_3").Checked)
+            Assert.Equal("右回り", Find(Of ComboBox)(form, "combo_round_direc").Text)
+            Assert.Equal("高（ATTACK3回）", Find(Of ComboBox)(form, "combo_atk_accel").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LoadWithoutConfigShowsZeroInEveryBox()
+        Using form = OpenForm()
+            Dim boxes = New Control() {form}.SelectMany(AddressOf AllControls).OfType(Of TextBoxBase)().ToList()
+            Assert.NotEmpty(boxes)
+            Assert.All(boxes, Sub(box) Assert.Equal("0", box.Text))
+        End Using
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    <Fact>
+    Public Sub SaveWritesConfigSettingLuaAndNewDat()
+        Using form = OpenForm("wait_range=7", "round_direc=-1")
+            Find(Of CheckBox)(form, "check_act_type").Checked = True
+            Find(Of TextBox)(form, "wait_range").Text = "12"
+            ClickAndCloseMessage(form, "Button3")
+        End Using
+        Dim config = File.ReadAllLines(configPath)
+        Assert.Equal("[setting]", config(0))
+        Assert.Equal(1, config.Count(Function(line) line.StartsWith("wait_range=")))
+        Assert.Contains("wait_range=12", config)
+        Assert.Contains("act_type=1", config)
+        Assert.Contains("round_direc=-1", config)
+        Dim lua = File.ReadAllLines("setting.lua")
+        Assert.Contains("ACT_TYPE = 1", lua)
+        Assert.Contains("WAIT_RANGE = 12", lua)
+        Assert.Contains("ROUND_DIREC = -1", lua)
+        Assert.Equal({"NEW"}, File.ReadAllLines("new.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub ResetFriendsLeavesOneEmptyLine()
+        File.WriteAllText("friend.ini", "1234" & Environment.NewLine)
+        Using form = OpenForm()
+            ClickAndCloseMessage(form, "Button2")
+        End Using
+        Assert.Equal(Environment.NewLine, File.ReadAllText("friend.ini"))
+    End Sub
+End Class
