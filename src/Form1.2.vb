@@ -100,7 +100,7 @@ Partial Public Class Form1
         skl_range.Text = tmp_skl_range
         tmp_maai_range = GetPrivateProfileInt("setting", "maai_range", 0, iniFileName)
         tmp_maai_switch = GetPrivateProfileInt("setting", "maai_switch", 0, iniFileName)
-        maai_range.Text = tmp_maai_switch
+        maai_range.Text = tmp_maai_range
         tmp_option_mode = GetPrivateProfileInt("setting", "option_mode", 0, iniFileName)
         tmp_no_side_atk = GetPrivateProfileInt("setting", "no_side_atk", 0, iniFileName)
         tmp_near_pc = GetPrivateProfileInt("setting", "near_pc", 0, iniFileName)
@@ -226,7 +226,7 @@ Partial Public Class Form1
         If tmp_active_priority = 1 Then check_active_priority.Checked = True
         If tmp_owner_target = 1 Then check_owner_target.Checked = True
         If tmp_lv_filter = 1 Then check_lv_filter.Checked = True
-        If tmp_maai_range = 1 Then check_maai_switch.Checked = True
+        If tmp_maai_switch = 1 Then check_maai_switch.Checked = True
         If tmp_option_mode = 1 Then check_option_mode.Checked = True
         If tmp_no_side_atk = 1 Then check_no_side_atk.Checked = True
         If tmp_near_pc = 1 Then check_near_pc.Checked = True

@@ -60,6 +60,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub LoadShowsMaaiSwitchAndRangeUnderTheirOwnNames()
+        Using form = OpenForm("maai_switch=1", "maai_range=4")
+            Assert.True(Find(Of CheckBox)(form, "check_maai_switch").Checked)
+            Assert.Equal("4", Find(Of TextBox)(form, "maai_range").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoadWithoutConfigShowsZeroInEveryBox()
         Using form = OpenForm()
             Dim boxes = New Control() {form}.SelectMany(AddressOf AllControls).OfType(Of TextBoxBase)().ToList()
