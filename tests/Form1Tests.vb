@@ -108,4 +108,16 @@ Public Class Form1Tests
         End Using
         Assert.Equal(Environment.NewLine, File.ReadAllText("friend.ini"))
     End Sub
+
+    <Fact>
+    Public Sub TalkButtonStartsHomuntalkFromPath()
+        Using form = OpenForm()
+            Find(Of Button)(form, "Button1").PerformClick()
+        End Using
+        Dim deadline = DateTime.Now.AddSeconds(10)
+        While Not (File.Exists("homuntalk.log") AndAlso File.ReadAllText("homuntalk.log").Contains(workDir)) AndAlso DateTime.Now < deadline
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.Contains("homuntalk.exe started in " & workDir, File.ReadAllText("homuntalk.log"))
+    End Sub
 End Class
