@@ -22,9 +22,9 @@ Public Class Form1Tests
         Directory.Delete(workDir, True)
     End Sub
 
-    Private Shared Function OpenForm(ParamArray configLines As String()) As Form1
+    Private Function OpenForm(ParamArray configLines As String()) As Form1
         If configLines.Length > 0 Then
-            File.WriteAllLines(Path.Combine(Application.StartupPath, "config.ini"), {"[setting]"}.Concat(configLines))
+            File.WriteAllLines(configPath, {"[setting]"}.Concat(configLines))
         End If
         Dim form As New Form1()
         form.Show()
