@@ -88,7 +88,7 @@ static int find_key(char lines[][LINE_SIZE], int n, const char *app, const char 
         } else if (inside) {
             if (key_value(lines[i], key))
                 return i;
-            if (*trim(strcpy(name, lines[i])))
+            if (lines[i][strspn(lines[i], " \t")])
                 *section_end = i + 1;
         }
     }
@@ -98,13 +98,14 @@ static int find_key(char lines[][LINE_SIZE], int n, const char *app, const char 
 int GetPrivateProfileInt(const char *app, const char *key, int def, const char *file)
 {
     static char lines[MAX_LINES][LINE_SIZE];
-    char path[LINE_SIZE], value[LINE_SIZE], *v;
+    char path[LINE_SIZE];
+    const char *v;
     int n, line, end;
     unix_path(file, path, sizeof path);
     if ((n = read_lines(path, lines)) < 0 || (line = find_key(lines, n, app, key, &end)) < 0)
         return def;
-    strcpy(value, key_value(lines[line], key));
-    v = trim(value);
+    v = key_value(lines[line], key);
+    v += strspn(v, " \t");
     return *v ? (int)strtol(v, NULL, 10) : def;
 }
 

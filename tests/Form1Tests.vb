@@ -70,7 +70,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub LoadWithoutConfigShowsZeroInEveryBox()
         Using form = OpenForm()
-            Dim boxes = New Control() {form}.SelectMany(AddressOf AllControls).OfType(Of TextBoxBase)().ToList()
+            Dim boxes = AllControls(form).OfType(Of TextBoxBase)().ToList()
             Assert.NotEmpty(boxes)
             Assert.All(boxes, Sub(box) Assert.Equal("0", box.Text))
         End Using
