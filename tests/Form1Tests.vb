@@ -80,10 +80,24 @@ Public Class Form1Tests
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
+    ''' <summary>A value for every key Form1_Load reads: each box its own number, each flag 1, each choice not its first.</summary>
+    Private Shared ReadOnly EveryKey As String() =
+        {"wait_range", "che_search_range", "hom_search_range", "h_attack_hp_max", "h_attack_sp_max", "idiot_lv", "predator_lv",
+         "no_skill_lv", "atk_range", "skl_range", "maai_range", "near_pc_range", "skill_sp", "auto_skill_lv", "skill_delay",
+         "boost_hp", "skill_per_100", "skill_per_80", "skill_per_60", "skill_per_40", "skill_per_20", "first_skill_per", "app_hp",
+         "app_lv", "app_delay", "app_stop_count", "round_area", "degree_inclement", "start_time", "round_speed", "msg_time",
+         "hateful_lv", "no_skill_mdef1", "no_skill_mdef2", "no_skill_holy", "no_skill_Dark", "battle_range", "sbr_time", "mc_lv",
+         "bl_lv", "bl_hp"}.Select(Function(key, i) key & "=" & (10 + i)).Concat(
+        {"act_type", "act_type_switch", "atk_priority1", "active_priority", "owner_target", "lv_filter", "maai_switch",
+         "option_mode", "no_side_atk", "near_pc", "atk_pc_to_mob", "atk_mob_to_pc", "as_switch", "first_skill", "skill_on_attack",
+         "as_type", "app_switch", "app_type", "app_safety", "homuntalk", "random_msg", "auto_friend_load", "owner_cover",
+         "sit_ramble", "semi_auto_sbr", "mc_switch", "mc_type", "bl_switch"}.Select(Function(key) key & "=1")).Concat(
+        {"atk_priority2=3", "round_type=4", "round_direc=-1", "sideatk_lv=2", "atk_accel=1"}).ToArray()
+
     <Fact>
     Public Sub SaveWritesConfigSettingLuaAndNewDat()
-        Using form = OpenForm("wait_range=7", "round_direc=-1")
-            Find(Of CheckBox)(form, "check_act_type").Checked = True
+        Using form = OpenForm(EveryKey)
+            Find(Of CheckBox)(form, "check_act_type").Checked = False
             Find(Of TextBox)(form, "wait_range").Text = "12"
             ClickAndCloseMessage(form, "Button3")
         End Using
@@ -91,10 +105,11 @@ Public Class Form1Tests
         Assert.Equal("[setting]", config(0))
         Assert.Equal(1, config.Count(Function(line) line.StartsWith("wait_range=")))
         Assert.Contains("wait_range=12", config)
-        Assert.Contains("act_type=1", config)
-        Assert.Contains("round_direc=-1", config)
+        Assert.Contains("act_type=0", config)
+        Assert.All(EveryKey.Where(Function(line) Not line.StartsWith("wait_range=") AndAlso Not line.StartsWith("act_type=")),
+                   Sub(line) Assert.Contains(line, config))
         Dim lua = File.ReadAllLines("setting.lua")
-        Assert.Contains("ACT_TYPE = 1", lua)
+        Assert.Contains("ACT_TYPE = 0", lua)
         Assert.Contains("WAIT_RANGE = 12", lua)
         Assert.Contains("ROUND_DIREC = -1", lua)
         Assert.Equal({"NEW"}, File.ReadAllLines("new.dat"))
