@@ -64,17 +64,17 @@ Partial Public Class Form1
         lpString.Capacity = 256
         ' Each temporary holds the raw integer from the file. A missing key yields 0, so 0 must
         ' stay a harmless "off" or first-option value for every setting.
-        Dim tmp_act_type As Int32, tmp_act_type_switch As Int32, tmp_wait_rage As Int32, tmp_atk_priority1 As Int32, tmp_atk_priority2 As Int32, tmp_active_priority As Int32, tmp_che_search_range As Int32, tmp_hom_search_range As Int32, tmp_owner_target As Int32, tmp_h_attack_hp_max As Int32, tmp_h_attack_sp_max As Int32, tmp_lv_filter As Int32, tmp_idiot_lv As Int32, tmp_predator_lv As Int32, tmp_no_skill_lv As Int32, tmp_atk_range As Int32, tmp_skl_range As Int32, tmp_maai_range As Int32, tmp_maai_switch As Int32, tmp_option_mode As Int32, tmp_no_side_atk As Int32, tmp_near_pc As Int32, tmp_near_pc_range As Int32, tmp_atk_pc_to_mob As Int32, tmp_atk_mob_to_pc As Int32, tmp_as_switch As Int32, tmp_first_skill As Int32, tmp_skill_on_attack As Int32, tmp_skill_sp As Int32, tmp_as_type As Int32, tmp_auto_skill_lv As Int32, tmp_skill_delay As Int32, tmp_boost_hp As Int32
+        Dim tmp_act_type As Int32, tmp_act_type_switch As Int32, tmp_wait_range As Int32, tmp_atk_priority1 As Int32, tmp_atk_priority2 As Int32, tmp_active_priority As Int32, tmp_che_search_range As Int32, tmp_hom_search_range As Int32, tmp_owner_target As Int32, tmp_h_attack_hp_max As Int32, tmp_h_attack_sp_max As Int32, tmp_lv_filter As Int32, tmp_idiot_lv As Int32, tmp_predator_lv As Int32, tmp_no_skill_lv As Int32, tmp_atk_range As Int32, tmp_skl_range As Int32, tmp_maai_range As Int32, tmp_maai_switch As Int32, tmp_option_mode As Int32, tmp_no_side_atk As Int32, tmp_near_pc As Int32, tmp_near_pc_range As Int32, tmp_atk_pc_to_mob As Int32, tmp_atk_mob_to_pc As Int32, tmp_as_switch As Int32, tmp_first_skill As Int32, tmp_skill_on_attack As Int32, tmp_skill_sp As Int32, tmp_as_type As Int32, tmp_auto_skill_lv As Int32, tmp_skill_delay As Int32, tmp_boost_hp As Int32
         Dim tmp_first_skill_per As Int32, tmp_skill_per_20 As Int32, tmp_skill_per_40 As Int32, tmp_skill_per_60 As Int32, tmp_skill_per_80 As Int32, tmp_skill_per_100 As Int32, tmp_app_switch As Int32, tmp_app_hp As Int32, tmp_app_type As Int32, tmp_app_lv As Int32, tmp_app_delay As Int32, tmp_safety As Int32, tmp_app_stop_count As Int32, tmp_round_type As Int32, tmp_round_area As Int32, tmp_round_direc As Int32, tmp_degree_inclement As Int32, tmp_start_time As Int32, tmp_round_speed As Int32, tmp_homuntalk As Int32, tmp_random_msg As Int32, tmp_msg_time As Int32, tmp_auto_friend_load As Int32, tmp_sideatk_lv As Int32, tmp_hateful_lv As Int32, tmp_no_skill_mdef1 As Int32, tmp_no_skill_mdef2 As Int32, tmp_no_skill_holy As Int32, tmp_no_skill_Dark As Int32, tmp_battle_range As Int32, tmp_atk_accel As Int32, tmp_owner_cover As Int32, tmp_ramble As Int32, tmp_semi_auto_sbr As Int32, tmp_sbr_time As Int32, tmp_mc_switch As Int32, tmp_mc_type As Int32, tmp_mc_lv As Int32, tmp_bl_switch As Int32, tmp_bl_lv As Int32, tmp_bl_hp As Int32
 
 
         '行動設定
         tmp_act_type = GetPrivateProfileInt("setting", "act_type", 0, iniFileName)
         tmp_act_type_switch = GetPrivateProfileInt("setting", "act_type_switch", 0, iniFileName)
-        tmp_wait_rage = GetPrivateProfileInt("setting", "wait_range", 0, iniFileName)
+        tmp_wait_range = GetPrivateProfileInt("setting", "wait_range", 0, iniFileName)
         ' The Int32 is turned into its decimal text on assignment, so 12 shows as "12" and -5
         ' shows as "-5".
-        wait_range.Text = tmp_wait_rage
+        wait_range.Text = tmp_wait_range
         tmp_atk_priority1 = GetPrivateProfileInt("setting", "atk_priority1", 0, iniFileName)
         tmp_atk_priority2 = GetPrivateProfileInt("setting", "atk_priority2", 0, iniFileName)
         tmp_active_priority = GetPrivateProfileInt("setting", "active_priority", 0, iniFileName)
