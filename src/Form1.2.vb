@@ -1,4 +1,3 @@
-Imports System.Text
 Imports System.Runtime.InteropServices
 
 
@@ -60,8 +59,6 @@ Partial Public Class Form1
         ' "D:\" becomes "D:\config.ini".
         If ini_path.EndsWith("\") = False Then ini_path += "\"
         iniFileName = ini_path + iniFileName
-        Dim lpString As New StringBuilder()
-        lpString.Capacity = 256
         ' Each temporary holds the raw integer from the file. A missing key yields 0, so 0 must
         ' stay a harmless "off" or first-option value for every setting.
         Dim tmp_act_type As Int32, tmp_act_type_switch As Int32, tmp_wait_range As Int32, tmp_atk_priority1 As Int32, tmp_atk_priority2 As Int32, tmp_active_priority As Int32, tmp_che_search_range As Int32, tmp_hom_search_range As Int32, tmp_owner_target As Int32, tmp_h_attack_hp_max As Int32, tmp_h_attack_sp_max As Int32, tmp_lv_filter As Int32, tmp_idiot_lv As Int32, tmp_predator_lv As Int32, tmp_no_skill_lv As Int32, tmp_atk_range As Int32, tmp_skl_range As Int32, tmp_maai_range As Int32, tmp_maai_switch As Int32, tmp_option_mode As Int32, tmp_no_side_atk As Int32, tmp_near_pc As Int32, tmp_near_pc_range As Int32, tmp_atk_pc_to_mob As Int32, tmp_atk_mob_to_pc As Int32, tmp_as_switch As Int32, tmp_first_skill As Int32, tmp_skill_on_attack As Int32, tmp_skill_sp As Int32, tmp_as_type As Int32, tmp_auto_skill_lv As Int32, tmp_skill_delay As Int32, tmp_boost_hp As Int32
